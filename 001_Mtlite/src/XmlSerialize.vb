@@ -15,11 +15,11 @@ Public Class XmlSerialize
     Public Shared Sub U_DeSerialize(ByVal FilePath As String, ByRef us As UserSetting)
         Dim XmlSerializer As New XmlSerializer(GetType(UserSetting))
         ' FileMode.Open throws FileNotFoundException when no settings file exists yet.
-        Dim XmlFileStream As New FileStream(FilePath, FileMode.Open)
+        Using XmlFileStream As New FileStream(FilePath, FileMode.Open)
 
-        ' The caller's variable is replaced by a new instance, not filled in place.
-        us = CType(XmlSerializer.Deserialize(XmlFileStream), UserSetting)
-        XmlFileStream.Close()
+            ' The caller's variable is replaced by a new instance, not filled in place.
+            us = CType(XmlSerializer.Deserialize(XmlFileStream), UserSetting)
+        End Using
     End Sub
 
 
@@ -35,10 +35,10 @@ Public Class XmlSerialize
     Public Shared Sub S_DeSerialize(ByVal FilePath As String, ByRef sd As SaveData)
         Dim XmlSerializer As New XmlSerializer(GetType(SaveData))
         ' Same rules as the settings pair: a missing file throws, saving overwrites.
-        Dim XmlFileStream As New FileStream(FilePath, FileMode.Open)
+        Using XmlFileStream As New FileStream(FilePath, FileMode.Open)
 
-        sd = CType(XmlSerializer.Deserialize(XmlFileStream), SaveData)
-        XmlFileStream.Close()
+            sd = CType(XmlSerializer.Deserialize(XmlFileStream), SaveData)
+        End Using
     End Sub
 
 End Class
