@@ -33,7 +33,7 @@ Partial Class MsgReSettingEditForm
         Me.Voice3Txt = New System.Windows.Forms.TextBox
         Me.Voice2Txt = New System.Windows.Forms.TextBox
         Me.Voice1Txt = New System.Windows.Forms.TextBox
-        Me.MC1_WinVoice3Label = New System.Windows.Forms.Label
+        Me.Voice3Label = New System.Windows.Forms.Label
         Me.Voice2Label = New System.Windows.Forms.Label
         Me.Voice1Label = New System.Windows.Forms.Label
         Me.TextEditField = New System.Windows.Forms.GroupBox
@@ -101,7 +101,7 @@ Partial Class MsgReSettingEditForm
         Me.VoiceEditField.Controls.Add(Me.Voice3Txt)
         Me.VoiceEditField.Controls.Add(Me.Voice2Txt)
         Me.VoiceEditField.Controls.Add(Me.Voice1Txt)
-        Me.VoiceEditField.Controls.Add(Me.MC1_WinVoice3Label)
+        Me.VoiceEditField.Controls.Add(Me.Voice3Label)
         Me.VoiceEditField.Controls.Add(Me.Voice2Label)
         Me.VoiceEditField.Controls.Add(Me.Voice1Label)
         Me.VoiceEditField.Location = New System.Drawing.Point(7, 116)
@@ -171,14 +171,14 @@ Partial Class MsgReSettingEditForm
         Me.Voice1Txt.TabIndex = 1
         Me.Voice1Txt.Tag = "0"
         '
-        'MC1_WinVoice3Label
+        'Voice3Label
         '
-        Me.MC1_WinVoice3Label.AutoSize = True
-        Me.MC1_WinVoice3Label.Location = New System.Drawing.Point(15, 69)
-        Me.MC1_WinVoice3Label.Name = "MC1_WinVoice3Label"
-        Me.MC1_WinVoice3Label.Size = New System.Drawing.Size(17, 12)
-        Me.MC1_WinVoice3Label.TabIndex = 6
-        Me.MC1_WinVoice3Label.Text = "3："
+        Me.Voice3Label.AutoSize = True
+        Me.Voice3Label.Location = New System.Drawing.Point(15, 69)
+        Me.Voice3Label.Name = "Voice3Label"
+        Me.Voice3Label.Size = New System.Drawing.Size(17, 12)
+        Me.Voice3Label.TabIndex = 6
+        Me.Voice3Label.Text = "3："
         '
         'Voice2Label
         '
@@ -465,7 +465,7 @@ Partial Class MsgReSettingEditForm
     Friend WithEvents Voice3Txt As System.Windows.Forms.TextBox
     Friend WithEvents Voice2Txt As System.Windows.Forms.TextBox
     Friend WithEvents Voice1Txt As System.Windows.Forms.TextBox
-    Friend WithEvents MC1_WinVoice3Label As System.Windows.Forms.Label
+    Friend WithEvents Voice3Label As System.Windows.Forms.Label
     Friend WithEvents Voice2Label As System.Windows.Forms.Label
     Friend WithEvents Voice1Label As System.Windows.Forms.Label
     Friend WithEvents TextEditField As System.Windows.Forms.GroupBox
